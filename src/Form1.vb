@@ -262,7 +262,7 @@ ByVal lpFileName As String) As Int32
     Private Function checkItems() As Boolean
         Dim hantei As Boolean = False
         Try
-            Dim rowNum As Integer = DataGridView1.Rows.GetRowCount(DataGridViewElementStates.Displayed)
+            Dim rowNum As Integer = DataGridView1.Rows.GetRowCount(DataGridViewElementStates.Visible)
             Dim i As Integer = 0
             While i < rowNum
 
@@ -684,6 +684,33 @@ ByVal lpFileName As String) As Int32
 
     End Sub
 
+    Public Sub MyBackgroundWorkHandler(ByVal sender As Object, ByVal e As DoWorkEventArgs)
+        Dim args As Collection = e.Argument
+        Dim asin As String = args("asin")
+
+        '読み込むとすぐに1-Clickで注文する注文ページ
+        Dim filePath As String = tempDir & "\" & asin & "_" & Guid.NewGuid().ToString("N") & ".htm"
+        page = "<html><head><meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8""></head>" & _
+            "<body onload=""document.forms[0].submit()"">" & _
+            "<form method=""post"" action=""https://www.amazon.co.jp/gp/one-click/one-click.html"">" & _
+            "<input type=""hidden"" name=""asin"" value=""" & HttpUtility.HtmlAttributeEncode(asin) & """>" & _
+            "<input type=""hidden"" name=""tag"" value=""" & HttpUtility.HtmlAttributeEncode(getTagID()) & """>" & _
+            "</form></body></html>"
+        File.WriteAllText(filePath, page, Encoding.UTF8)
+
+        Dim IE As InternetExplorer = New InternetExplorerClass
+        IE.PutProperty("filePath", filePath)
+        IE.PutProperty("asin", asin)
+        IE.PutProperty("order", args("order"))
+        IE.PutProperty("index", args("index"))
+        IE.PutProperty("productName", args("productName"))
+        IE.PutProperty("turbo", 0)
+        IECollection.Add(filePath, IE)
+        AddHandler IE.DocumentComplete, AddressOf object_DocumentComplete
+        IE.Visible = debug
+        IE.Navigate(filePath)
+    End Sub
+
     Public Sub MyCompleteHandler(ByVal sender As Object, ByVal e As _
    RunWorkerCompletedEventArgs)
 
@@ -815,11 +842,11 @@ ByVal lpFileName As String) As Int32
         MsgBox(getTagID())
     End Sub
 
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click, チェック開始BToolStripMenuItem.Click
         startCheck()
     End Sub
 
-    Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles Button2.Click, チェック停止PToolStripMenuItem.Click
         stopCheck()
     End Sub
 
