@@ -11,6 +11,7 @@ Imports System.IO
 Imports System.Net
 Imports System.Runtime.InteropServices
 Imports System.Text
+Imports System.Text.RegularExpressions
 Imports System.Threading
 Imports HtmlAgilityPack
 
@@ -86,7 +87,12 @@ Public Class InternetExplorerClass
                 Console.WriteLine(loaded.documentElement.innerText)
             End If
             Dim URL As Object = loaded.URL
-            RaiseEvent DocumentComplete(Me, URL)
+            Try
+                RaiseEvent DocumentComplete(Me, URL)
+            Catch ex As Exception
+                ' As with Internet Explorer, a failing event handler doesn't stop the browser.
+                Console.Error.WriteLine("DocumentComplete: " & ex.ToString())
+            End Try
             SyncLock gate
                 If pending Is Nothing AndAlso loaded.SubmitsOnLoad Then
                     pending = loaded.forms(0).Submission(Nothing)
@@ -285,13 +291,13 @@ Public Class HTMLElement
         Get
             Dim text As New StringBuilder()
             For Each part As HtmlNode In node.DescendantsAndSelf()
-                If part.NodeType = HtmlNodeType.Text AndAlso Not part.Ancestors().Any(Function(a) a.Name = "script" OrElse a.Name = "style") Then
-                    text.Append(WebUtility.HtmlDecode(part.InnerText))
+                If part.NodeType = HtmlNodeType.Text AndAlso Not part.Ancestors().Any(Function(a) a.Name = "script" OrElse a.Name = "style" OrElse a.Name = "title") Then
+                    If part.InnerText.Trim() <> "" Then text.Append(WebUtility.HtmlDecode(part.InnerText.Trim()))
                 ElseIf part.Name = "br" OrElse part.Name = "p" OrElse part.Name = "div" OrElse part.Name = "tr" OrElse part.Name = "li" OrElse part.Name = "h1" OrElse part.Name = "h2" Then
                     text.AppendLine()
                 End If
             Next
-            Return text.ToString().Trim()
+            Return Regex.Replace(text.ToString(), "\n\s*\n", vbLf).Trim()
         End Get
     End Property
 

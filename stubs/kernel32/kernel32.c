@@ -4,7 +4,7 @@
  * declare. It reads and writes INI files as Windows does: [section] headers and key=value lines,
  * section and key names compared without regard to case, a default when the key is missing, a new
  * file, section or key made when written, and `\` taken as a path separator. The program's
- * App.config maps KERNEL32.DLL to this library.
+ * App.config maps KERNEL32.DLL to this library. Strings are UTF-8, as Mono passes them.
  */
 #include <ctype.h>
 #include <stdio.h>
@@ -101,12 +101,43 @@ static int find(const char *text, const char *section, const char *key, const ch
     return found_section;
 }
 
+/* Bytes that the UTF-8 character starting with `lead` takes, and the UTF-16 units it makes. */
+static size_t char_bytes(unsigned char lead)
+{
+    return lead >= 0xF0 ? 4 : lead >= 0xE0 ? 3 : lead >= 0xC0 ? 2 : 1;
+}
+
+/*
+ * Mono passes each String of a Visual Basic Declare as a writable buffer of its UTF-8 bytes and,
+ * on return, reads back as many bytes as the String had UTF-16 units. Where a String holds
+ * characters of more than one byte, that cuts one of them, and Mono throws. This leaves whole
+ * characters in the part that is read back, padded with spaces: only the caller's own copy of an
+ * argument changes, which GetIni and PutIni don't read again.
+ */
+static void keep_whole(const char *arg)
+{
+    char *s = (char *)arg;
+    size_t bytes, units = 0, i, keep = 0;
+    if (!s)
+        return;
+    bytes = strlen(s);
+    for (i = 0; i < bytes; i += char_bytes((unsigned char)s[i]))
+        units += char_bytes((unsigned char)s[i]) == 4 ? 2 : 1;
+    if (units >= bytes)
+        return;
+    while (keep + char_bytes((unsigned char)s[keep]) <= units)
+        keep += char_bytes((unsigned char)s[keep]);
+    memset(s + keep, ' ', units - keep);
+}
+
 static unsigned int copy_out(char *buffer, unsigned int size, const char *s, size_t n)
 {
+    size_t whole = 0;
     if (size == 0)
         return 0;
-    if (n > size - 1)
-        n = size - 1;
+    while (whole < n && whole + char_bytes((unsigned char)s[whole]) <= size - 1)
+        whole += char_bytes((unsigned char)s[whole]);
+    n = whole;
     memcpy(buffer, s, n);
     buffer[n] = '\0';
     return (unsigned int)n;
@@ -131,11 +162,15 @@ unsigned int GetPrivateProfileStringA(const char *section, const char *key, cons
         n = copy_out(buffer, size, d, de - d);
     }
     free(text);
+    keep_whole(section);
+    keep_whole(key);
+    keep_whole(def);
+    keep_whole(file);
     return n;
 }
 
-int WritePrivateProfileStringA(const char *section, const char *key, const char *value,
-                               const char *file)
+static int write_string(const char *section, const char *key, const char *value,
+                        const char *file)
 {
     if (!section || !key)
         return 0;
@@ -183,4 +218,15 @@ int WritePrivateProfileStringA(const char *section, const char *key, const char 
     free(insert);
     free(text);
     return 1;
+}
+
+int WritePrivateProfileStringA(const char *section, const char *key, const char *value,
+                               const char *file)
+{
+    int done = write_string(section, key, value, file);
+    keep_whole(section);
+    keep_whole(key);
+    keep_whole(value);
+    keep_whole(file);
+    return done;
 }
