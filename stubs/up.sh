@@ -15,8 +15,10 @@ if [ -z "${DISPLAY:-}" ]; then
 fi
 export LANG=C.UTF-8 MONO_IOMAP=all windir="$stubs/windows" PYTHONUNBUFFERED=1 PYTHONIOENCODING=utf-8
 port=${AMABAN_STUB_PORT:-18080}
-mono "$stubs/amazon/bin/Debug/net48/amazon.exe" "$port" "$AMABAN_STUB_DATA" >"${AMAZON_LOG:-/dev/stdout}" 2>&1 & pids+=($!)
-/usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:25 >"${SMTP_LOG:-/dev/stdout}" 2>&1 & pids+=($!)
+if [ -n "${AMAZON_LOG:-}" ]; then exec 6>"$AMAZON_LOG"; else exec 6>&1; fi
+if [ -n "${SMTP_LOG:-}" ]; then exec 7>"$SMTP_LOG"; else exec 7>&1; fi
+mono "$stubs/amazon/bin/Debug/net48/amazon.exe" "$port" "$AMABAN_STUB_DATA" >&6 2>&1 & pids+=($!)
+/usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:25 >&7 2>&1 & pids+=($!)
 export http_proxy=http://127.0.0.1:$port
 for _ in $(seq 100); do
   (exec 3<>/dev/tcp/127.0.0.1/$port && exec 4<>/dev/tcp/127.0.0.1/25) 2>/dev/null && break
