@@ -108,7 +108,7 @@ Public Class InternetExplorerClass
             If Not (url.StartsWith("http://", StringComparison.OrdinalIgnoreCase) OrElse url.StartsWith("https://", StringComparison.OrdinalIgnoreCase)) Then
                 If url.StartsWith("file:", StringComparison.OrdinalIgnoreCase) Then url = New Uri(url).LocalPath
                 Dim localPath As String = Path.GetFullPath(url.Replace("\", "/"))
-                Return New HTMLDocument(Me, New Uri(localPath).AbsoluteUri, File.ReadAllText(url))
+                Return New HTMLDocument(Me, New Uri(localPath).AbsoluteUri, File.ReadAllText(localPath))
             End If
             For hop As Integer = 1 To 20
                 Dim web As HttpWebRequest = WebRequest.Create(New Uri("http" & url.Substring(url.IndexOf(":"))))
@@ -232,7 +232,7 @@ Public Class HTMLDocument
         Return html.DocumentNode.Descendants(tagName.ToLowerInvariant()).Select(Function(n) New HTMLElement(Me, n)).ToList()
     End Function
 
-    Public ReadOnly Property forms() As List(Of HTMLElement)
+    Friend ReadOnly Property forms() As List(Of HTMLElement)
         Get
             Return getElementsByTagName("form")
         End Get
@@ -259,18 +259,6 @@ Public Class HTMLElement
         Me.owner = owner
         Me.node = node
     End Sub
-
-    Public ReadOnly Property tagName() As String
-        Get
-            Return node.Name.ToUpperInvariant()
-        End Get
-    End Property
-
-    Public ReadOnly Property id() As String
-        Get
-            Return node.GetAttributeValue("id", "")
-        End Get
-    End Property
 
     Public ReadOnly Property type() As String
         Get
@@ -306,10 +294,6 @@ Public Class HTMLElement
         If type <> "image" AndAlso type <> "submit" Then Return
         Dim form As HtmlNode = node.Ancestors("form").FirstOrDefault()
         If form IsNot Nothing Then owner.Submit(New HTMLElement(owner, form), Me)
-    End Sub
-
-    Public Sub submit()
-        owner.Submit(Me, Nothing)
     End Sub
 
     ' The navigation that submitting this form makes, with the clicked input's own value.
