@@ -101,7 +101,7 @@ static int find(const char *text, const char *section, const char *key, const ch
     return found_section;
 }
 
-/* Bytes that the UTF-8 character starting with `lead` takes, and the UTF-16 units it makes. */
+/* Bytes that the UTF-8 character starting with `lead` takes. */
 static size_t char_bytes(unsigned char lead)
 {
     return lead >= 0xF0 ? 4 : lead >= 0xE0 ? 3 : lead >= 0xC0 ? 2 : 1;
@@ -135,7 +135,9 @@ static unsigned int copy_out(char *buffer, unsigned int size, const char *s, siz
     size_t whole = 0;
     if (size == 0)
         return 0;
-    while (whole < n && whole + char_bytes((unsigned char)s[whole]) <= size - 1)
+    /* whole characters only, as many as fit */
+    while (whole < n && whole + char_bytes((unsigned char)s[whole]) <= n &&
+           whole + char_bytes((unsigned char)s[whole]) <= size - 1)
         whole += char_bytes((unsigned char)s[whole]);
     n = whole;
     memcpy(buffer, s, n);
