@@ -79,7 +79,7 @@ Module Program
         ElseIf data.Setting("oneclick") <> "on" Then
             Reply(context, "text/html", Page("重要なお知らせ", "<h1>重要なお知らせ</h1><p>1-Click注文が有効になっていません。</p>"))
         ElseIf item.Stock <= 0 Then
-            Reply(context, "text/html", Page("在庫切れ", "<p>申し訳ありません。" & WebUtility.HtmlEncode(item.Title) & " は在庫切れです。</p>"))
+            SoldOut(context, item)
         Else
             Reply(context, "text/html", Page("パスワードの確認", "<form method=""post"" action=""https://www.amazon.co.jp/gp/flex/checkout/sign-in/select.html"">" & _
                 "<input type=""hidden"" name=""asin"" value=""" & item.ASIN & """>" & _
@@ -95,13 +95,17 @@ Module Program
         ElseIf password <> data.Setting("password") Then
             Reply(context, "text/html", Page("サインイン", "<p>内容に不備があります。パスワードを確認してください。</p>"))
         ElseIf item.Stock <= 0 Then
-            Reply(context, "text/html", Page("在庫切れ", "<p>申し訳ありません。" & WebUtility.HtmlEncode(item.Title) & " は在庫切れです。</p>"))
+            SoldOut(context, item)
         Else
             item.Stock -= 1
             data.Save()
             Console.WriteLine("ORDER " & item.ASIN & " " & item.Title & " (stock left: " & item.Stock & ")")
             Reply(context, "text/html", Page("注文の確定", "<h1>ご注文ありがとうございます。</h1><p>" & WebUtility.HtmlEncode(item.Title) & "</p>"))
         End If
+    End Sub
+
+    Private Sub SoldOut(ByVal context As HttpListenerContext, ByVal item As Item)
+        Reply(context, "text/html", Page("在庫切れ", "<p>申し訳ありません。" & WebUtility.HtmlEncode(item.Title) & " は在庫切れです。</p>"))
     End Sub
 
     ' ItemLookup and ItemSearch, answered with the response groups that the request names.
