@@ -50,6 +50,7 @@ Public Class BrowserTests
         Ui.Post(Sub() form.ブラウザ設定テストToolStripMenuItem.PerformClick())
 
         Assert.StartsWith("ブラウザテスト: OKをクリックするとブラウザが起動します。", Answer(DialogResult.OK))
-        WaitFor(Function() Output().Contains(New Uri(Path.Combine(Dir, "browserTest.htm")).AbsoluteUri & vbLf & "ブラウザ設定テスト" & vbLf))
+        WaitFor(Function() Output().Contains(New Uri(Path.Combine(Dir, "browserTest.htm")).AbsoluteUri & vbLf & "ブラウザ設定テスト" & vbLf & "テスト成功！" & vbLf))
+        Assert.DoesNotContain("スクリプトが実行されませんでした。", Output())
     End Sub
 End Class

@@ -3,10 +3,11 @@
 ' It is a plain browser without a window: it loads files and http(s) URLs, fetching both http and
 ' https over plain HTTP through the proxy that http_proxy names, follows redirects itself and keeps
 ' the URL's own scheme in LocationURL. Its Document offers documentElement.innerText,
-' getElementById, getElementsByTagName and an input's Click, which posts the input's form. A page
-' whose body onload calls document.forms[0].submit() has its first form submitted; no other script
-' runs. DocumentComplete is raised after each page, and while Visible each page's URL and text are
-' written to standard output.
+' getElementById, getElementsByTagName and an input's Click, which posts the input's form. Of a
+' page's body onload it runs two forms of statement: document.getElementById('id').innerText =
+' 'text', as the page loads, and document.forms[0].submit(), which submits the first form after
+' the page has loaded; no other script runs. DocumentComplete is raised after each page, and while
+' Visible each page's URL and text are written to standard output.
 Imports System.IO
 Imports System.Net
 Imports System.Runtime.InteropServices
@@ -213,6 +214,14 @@ Public Class HTMLDocument
         Me.browser = browser
         Me.URL = URL
         html.LoadHtml(text)
+        Dim body As HtmlNode = html.DocumentNode.SelectSingleNode("//body")
+        If body Is Nothing Then Return
+        For Each statement As Match In Regex.Matches(body.GetAttributeValue("onload", ""), "document\.getElementById\((['""])(.*?)\1\)\.innerText\s*=\s*(['""])(.*?)\3")
+            Dim node As HtmlNode = html.GetElementbyId(statement.Groups(2).Value)
+            If node Is Nothing Then Continue For
+            node.RemoveAllChildren()
+            node.AppendChild(html.CreateTextNode(WebUtility.HtmlEncode(statement.Groups(4).Value)))
+        Next
     End Sub
 
     Public ReadOnly Property documentElement() As HTMLElement
