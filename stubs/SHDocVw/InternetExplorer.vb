@@ -214,9 +214,7 @@ Public Class HTMLDocument
         Me.browser = browser
         Me.URL = URL
         html.LoadHtml(text)
-        Dim body As HtmlNode = html.DocumentNode.SelectSingleNode("//body")
-        If body Is Nothing Then Return
-        For Each statement As Match In Regex.Matches(body.GetAttributeValue("onload", ""), "document\.getElementById\((['""])(.*?)\1\)\.innerText\s*=\s*(['""])(.*?)\3")
+        For Each statement As Match In Regex.Matches(onload, "document\.getElementById\((['""])(.*?)\1\)\.innerText\s*=\s*(['""])(.*?)\3")
             Dim node As HtmlNode = html.GetElementbyId(statement.Groups(2).Value)
             If node Is Nothing Then Continue For
             node.RemoveAllChildren()
@@ -247,11 +245,18 @@ Public Class HTMLDocument
         End Get
     End Property
 
+    ' The body's onload script, or "" where there is none.
+    Private ReadOnly Property onload() As String
+        Get
+            Dim body As HtmlNode = html.DocumentNode.SelectSingleNode("//body")
+            Return If(body Is Nothing, "", body.GetAttributeValue("onload", ""))
+        End Get
+    End Property
+
     ' Whether the body's onload submits the first form.
     Friend ReadOnly Property SubmitsOnLoad() As Boolean
         Get
-            Dim body As HtmlNode = html.DocumentNode.SelectSingleNode("//body")
-            Return body IsNot Nothing AndAlso body.GetAttributeValue("onload", "").Replace(" ", "").Contains("document.forms[0].submit()") AndAlso forms.Count > 0
+            Return onload.Replace(" ", "").Contains("document.forms[0].submit()") AndAlso forms.Count > 0
         End Get
     End Property
 
