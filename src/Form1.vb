@@ -24,6 +24,7 @@ Public Class Form1
     Public debug As Boolean
     Public tagid As String
     Dim turboNum As Integer = 15
+    Dim checking As Boolean
     Dim configFile As String = System.IO.Directory.GetCurrentDirectory() & "\amaban.ini"
     Dim tempDir As String = System.IO.Directory.GetCurrentDirectory()
     Dim IECollection As System.Collections.Hashtable = New System.Collections.Hashtable()
@@ -62,11 +63,14 @@ ByVal lpFileName As String) As Int32
 
     Private Sub readConfig()
 
-        For i As Integer = GetIni("Item", "ItemNum", 0, configFile) To 0 Step -1
+        For i As Integer = 0 To GetIni("Item", "ItemNum", 0, configFile)
             Dim asin As String = GetIni("Item", "ASIN" & i.ToString(), "", configFile)
             Dim order As String = GetIni("Item", "Order" & i.ToString(), "0", configFile)
             If asin <> "" Then
+                Dim rowCount As Integer = DataGridView1.Rows.Count
                 Add(asin, order)
+                '取得できなかった商品も一覧に残す
+                If DataGridView1.Rows.Count = rowCount Then DataGridView1.Rows.Add(New Object() {"", asin, "", order})
             End If
         Next
 
@@ -162,6 +166,7 @@ ByVal lpFileName As String) As Int32
     End Sub
 
     Private Sub 削除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 削除ToolStripMenuItem.Click
+        If DataGridView1.SelectedRows.Count = 0 Then Return
         DataGridView1.Rows.RemoveAt(DataGridView1.SelectedRows(0).Index)
         DataGridView1.Sort(DataGridView1.Columns(0), ListSortDirection.Ascending)
     End Sub
@@ -236,7 +241,10 @@ ByVal lpFileName As String) As Int32
                 AddressOf Me.CheckBackgroundWorkHandler
             AddHandler checkBackgroundWorker.RunWorkerCompleted, _
                 AddressOf Me.CheckBackgroundWorkCompleteHandler
-            checkBackgroundWorker.RunWorkerAsync()
+            If checking = False Then
+                checking = True
+                checkBackgroundWorker.RunWorkerAsync()
+            End If
 
             sec = interval
         End If
@@ -248,6 +256,7 @@ ByVal lpFileName As String) As Int32
     End Sub
 
     Public Sub CheckBackgroundWorkCompleteHandler(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs)
+        checking = False
         If e.Result Then
             WindowState = FormWindowState.Normal
             Activate()
@@ -262,13 +271,18 @@ ByVal lpFileName As String) As Int32
     Private Function checkItems() As Boolean
         Dim hantei As Boolean = False
         Try
-            Dim rowNum As Integer = DataGridView1.Rows.GetRowCount(DataGridViewElementStates.Visible)
+            '一覧はUIスレッドで読み書きする
+            Dim rowNum As Integer = Invoke(New Func(Of Integer)(Function() DataGridView1.Rows.GetRowCount(DataGridViewElementStates.Visible)))
             Dim i As Integer = 0
             While i < rowNum
 
 
-                If DataGridView1.Item(1, i).Value IsNot Nothing Then
-                    Dim rtn As String = checkStatusByASIN(DataGridView1.Item(1, i).Value)
+                Dim checkedASIN As Object = Invoke(New Func(Of Object)(Function() DataGridView1.Item(1, i).Value))
+                If checkedASIN IsNot Nothing Then
+                    Dim rtn As String = checkStatusByASIN(checkedASIN)
+                    Invoke(New MethodInvoker(Sub()
+                    '問い合わせ中に一覧が変わった行は次のチェックに回す
+                    If Not checkedASIN.Equals(DataGridView1.Item(1, i).Value) Then Return
                     Dim orig As String = DataGridView1.Item(0, i).Value
                     DataGridView1.Item(0, i).Value = rtn
                     If orig = "在庫なし" And rtn = "在庫あり" Then
@@ -301,6 +315,7 @@ ByVal lpFileName As String) As Int32
 
                         End If
                     End If
+                    End Sub))
 
                     Thread.Sleep(800)
                 End If
@@ -357,6 +372,7 @@ ByVal lpFileName As String) As Int32
     End Sub
 
     Private Sub changeOrderNum()
+        If DataGridView1.SelectedRows.Count = 0 Then Return
         Dim index As Integer = DataGridView1.SelectedRows(0).Index
         Dim orderform As Order = New Order()
         orderform.form1 = Me
@@ -426,6 +442,7 @@ ByVal lpFileName As String) As Int32
     End Sub
 
     Private Sub 注文画面を開くToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 注文画面を開くToolStripMenuItem.Click
+        If DataGridView1.SelectedRows.Count = 0 Then Return
         Dim index As Integer = DataGridView1.SelectedRows(0).Index
         Dim asin As String = DataGridView1.Item(1, index).Value
         openOrderWindow(asin)
@@ -541,6 +558,10 @@ ByVal lpFileName As String) As Int32
     End Sub
 
     Public Sub object_DocumentComplete(ByVal pDisp As Object, ByRef URL As Object)
+        If InvokeRequired Then
+            Invoke(New DWebBrowserEvents2_DocumentCompleteEventHandler(AddressOf object_DocumentComplete), New Object() {pDisp, URL})
+            Return
+        End If
         Dim IE As InternetExplorer = pDisp
 
 
@@ -556,12 +577,12 @@ ByVal lpFileName As String) As Int32
 
             If IE.Document.documentElement.innerText.Contains("内容に不備があります") Then
                 log("サイン・インに失敗しました。設定されているパスワードが正しいか確認してください。")
+                My.Computer.FileSystem.DeleteFile(filePath)
+                IECollection.Remove(filePath)
                 If debug = False Then
                     IE.Quit()
                 End If
-            End If
-
-            If IE.Document.documentElement.innerText.Contains("ありがとうございます。") Or IE.Document.documentElement.innerText.Contains("ありがとうございました。") Then
+            ElseIf IE.Document.documentElement.innerText.Contains("ありがとうございます。") Or IE.Document.documentElement.innerText.Contains("ありがとうございました。") Then
 
 
                 If autoRetry = True Then
@@ -608,6 +629,9 @@ ByVal lpFileName As String) As Int32
 
                 log(productName + "の注文に失敗しました。AmazonのサイトにInternetExplorerでサインインしてください")
 
+                My.Computer.FileSystem.DeleteFile(filePath)
+                IECollection.Remove(filePath)
+
                 If debug = False Then
                     IE.Quit()
                 End If
@@ -619,6 +643,8 @@ ByVal lpFileName As String) As Int32
 
             If docs.documentElement.innerText.Contains("エラー") Then
                 log(productName + "の注文に失敗しました。システムエラーが発生したようです。")
+                My.Computer.FileSystem.DeleteFile(filePath)
+                IECollection.Remove(filePath)
                 If debug = False Then
                     IE.Quit()
                 End If
@@ -676,7 +702,12 @@ ByVal lpFileName As String) As Int32
                         End If
                     Next
                 Catch ex As Exception
-                    Dim hoge As String = ex.Message
+                    log(productName + "の注文に失敗しました。" + ex.Message)
+                    My.Computer.FileSystem.DeleteFile(filePath)
+                    IECollection.Remove(filePath)
+                    If debug = False Then
+                        IE.Quit()
+                    End If
                 End Try
 
             End If
@@ -757,8 +788,9 @@ ByVal lpFileName As String) As Int32
 
     Private Sub 最新版の確認ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 最新版の確認ToolStripMenuItem.Click
 
+        Dim IE As InternetExplorer = Nothing
         Try
-            Dim IE As InternetExplorer = New InternetExplorerClass
+            IE = New InternetExplorerClass
             IE.Navigate("http://www.amaban.example/amaban/version.txt")
 
             While IE.Busy
@@ -766,12 +798,13 @@ ByVal lpFileName As String) As Int32
             End While
             Dim latestVersion As String = IE.Document.documentElement.innerText.Split("@")(1)
 
-            If Application.ProductVersion >= latestVersion Then
+            If New System.Version(Application.ProductVersion) >= New System.Version(latestVersion) Then
                 MsgBox("お使いのバージョンは最新版です。", , "あまばん")
                 IE.Quit()
             End If
 
-            If Application.ProductVersion < latestVersion Then
+            If New System.Version(Application.ProductVersion) < New System.Version(latestVersion) Then
+                IE.Quit()
                 Dim result As Integer = MsgBox("新しいバージョンが見つかりました。最新版をダウンロードしますか？", MsgBoxStyle.OkCancel)
 
                 If (result = MsgBoxResult.Ok) Then
@@ -782,6 +815,7 @@ ByVal lpFileName As String) As Int32
 
             End If
         Catch ex As Exception
+            If IE IsNot Nothing Then IE.Quit()
             MsgBox("最新版の取得に失敗しました。", MsgBoxStyle.Exclamation)
         End Try
 

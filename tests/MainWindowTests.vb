@@ -18,7 +18,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ClosingWritesTheIniThatTheNextStartReads()
         WriteData("B000000001 0 その1", "B000000002 3 その2")
-        WriteIni({{"B000000001", "0"}, {"B000000002", "2"}})
+        WriteIni({{"B000000001", "0"}, {"B000000002", "2"}, {"B000000009", "1"}})
         Dim form As Form1 = Start()
         Ui.Run(Sub()
                    form.interval = 42
@@ -36,7 +36,8 @@ Public Class MainWindowTests
 
         Dim again As Form1 = Start()
 
-        Assert.Equal({"在庫あり|B000000002|その2|2", "在庫なし|B000000001|その1|0"}, Rows(again).OrderBy(Function(r) r).ToArray())
+        ' B000000009, which the shop doesn't know, is kept too.
+        Assert.Equal({"|B000000009||1", "在庫あり|B000000002|その2|2", "在庫なし|B000000001|その1|0"}, Rows(again).OrderBy(Function(r) r).ToArray())
         Assert.Equal(42, again.interval)
         Assert.Equal("42", Ui.Run(Function() again.Label1.Text))
         Assert.True(again.sendMailFlag)

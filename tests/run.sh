@@ -11,7 +11,7 @@ cp "$root/stubs/amazon/data.txt" "$AMABAN_STUB_DATA"
 . "$root/stubs/up.sh"
 cd "$root/tests/bin/Debug/net48"
 status=0
-mono xunit.console.exe nethomeipralsanixamaban.Tests.dll -noshadow -noappdomain -parallel none -xml "$work/results.xml" "$@" || status=$?
+mono nethomeipralsanixamaban.Tests.exe nethomeipralsanixamaban.Tests.exe -noshadow -noappdomain -parallel none -xml "$work/results.xml" "$@" || status=$?
 python3 - "$work/results.xml" <<'PY' || true
 import sys, xml.etree.ElementTree as ET
 a = ET.parse(sys.argv[1]).getroot().find('assembly')
