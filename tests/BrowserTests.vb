@@ -1,6 +1,6 @@
 Imports System.IO
 
-' J10 the item's page, J15 the version check, J16 the browser test.
+' The item's page, the version check, the browser test.
 Public Class BrowserTests
     Inherits ProgramTest
 

@@ -1,6 +1,6 @@
 Imports System.Threading
 
-' J7 the stock check.
+' The stock check.
 Public Class CheckTests
     Inherits ProgramTest
 

@@ -1,4 +1,4 @@
-' J2 add by searching, J3 add by ASIN, J4 clear, J5 delete, J6 order count.
+' Add by searching, add by ASIN, clear, delete, order count.
 Public Class ItemTests
     Inherits ProgramTest
 

@@ -1,6 +1,6 @@
 Imports System.IO
 
-' J1 start, J12 keeping the list and settings, J13 the tray.
+' Start, keeping the list and settings, the tray.
 Public Class MainWindowTests
     Inherits ProgramTest
 

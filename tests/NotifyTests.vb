@@ -3,7 +3,7 @@ Imports System.Text
 Imports System.Text.RegularExpressions
 Imports Settings = net.homeip.ralsanix.amaban.My.MySettings
 
-' J8 notifying on arrival and after an order: mail, sound, the item's page.
+' Notifying on arrival and after an order: mail, sound, the item's page.
 Public Class NotifyTests
     Inherits ProgramTest
 

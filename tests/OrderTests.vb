@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Text.RegularExpressions
 Imports Settings = net.homeip.ralsanix.amaban.My.MySettings
 
-' J9 ordering through 1-Click, and each page that the shop answers with.
+' Ordering through 1-Click, and each page that the shop answers with.
 Public Class OrderTests
     Inherits ProgramTest
 

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Settings = net.homeip.ralsanix.amaban.My.MySettings
 
-' J11 the settings window, J14 the about window.
+' The settings window, the about window.
 Public Class WindowTests
     Inherits ProgramTest
 
