@@ -44,7 +44,7 @@ Partial Class Form1
         Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.OrdrerNum = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.OrderNum = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.注文画面を開くToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.変更ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -185,7 +185,7 @@ Partial Class Form1
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridView1.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column3, Me.Column1, Me.Column2, Me.OrdrerNum})
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column3, Me.Column1, Me.Column2, Me.OrderNum})
         Me.DataGridView1.ContextMenuStrip = Me.ContextMenuStrip1
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
@@ -232,11 +232,11 @@ Partial Class Form1
         Me.Column2.ReadOnly = True
         Me.Column2.Width = 322
         '
-        'OrdrerNum
+        'OrderNum
         '
-        Me.OrdrerNum.HeaderText = "注文回数"
-        Me.OrdrerNum.Name = "OrdrerNum"
-        Me.OrdrerNum.Width = 90
+        Me.OrderNum.HeaderText = "注文回数"
+        Me.OrderNum.Name = "OrderNum"
+        Me.OrderNum.Width = 90
         '
         'ContextMenuStrip1
         '
@@ -422,7 +422,7 @@ Partial Class Form1
     Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents OrdrerNum As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OrderNum As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents 商品のクリアToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents ブラウザ設定テストToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

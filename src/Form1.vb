@@ -301,7 +301,6 @@ ByVal lpFileName As String) As Int32
                     End If
                     If orig = "在庫なし" And rtn = "在庫あり" Then
                         If sendMailFlag Then
-                            Dim asin As String = DataGridView1.Item(1, i).Value
                             sendMail(mailFrom, mailTo, SMTPServer, user, pass, DataGridView1.Item(2, i).Value + " が""在庫あり""になりました。")
                             log("メールを送信しました。")
                         End If
@@ -427,7 +426,7 @@ ByVal lpFileName As String) As Int32
             omsg.Subject = Subject
             omsg.Body = body1
             omsg.Fields("http://schemas.microsoft.com/cdo/configuration/sendusing") = 2
-            omsg.Fields("http://schemas.microsoft.com/cdo/configuration/smtsperver") = SMTPServer1
+            omsg.Fields("http://schemas.microsoft.com/cdo/configuration/smtpserver") = SMTPServer1
             omsg.Fields("http://schemas.microsoft.com/cdo/configuration/smtpserverport") = 25
             omsg.Fields("http://schemas.microsoft.com/cdo/configuration/smtpauthenticate") = 1
             omsg.Fields("http://schemas.microsoft.com/cdo/configuration/sendusername") = user1
