@@ -277,6 +277,8 @@ ByVal lpFileName As String) As Int32
             While i < rowNum
 
 
+                '問い合わせに失敗した行は次のチェックに回す
+                Try
                 Dim checkedASIN As Object = Invoke(New Func(Of Object)(Function() DataGridView1.Item(1, i).Value))
                 If checkedASIN IsNot Nothing Then
                     Dim rtn As String = checkStatusByASIN(checkedASIN)
@@ -318,6 +320,9 @@ ByVal lpFileName As String) As Int32
 
                     Thread.Sleep(800)
                 End If
+                Catch ex As Exception
+                    log(ex.Message)
+                End Try
                 i = i + 1
             End While
         Catch ex As Exception

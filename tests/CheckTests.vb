@@ -62,4 +62,17 @@ Public Class CheckTests
 
         WaitFor(Function() Rows(form).All(Function(r) r.StartsWith("在庫あり|")))
     End Sub
+
+    <Fact>
+    Public Sub AnItemThatCantBeLookedUpDoesntEndTheCheckOfTheRowsBelowIt()
+        WriteData("B000000001 0 あまばんテスト商品 その1")
+        WriteIni({{"B0UNKNOWN9", "0"}, {"B000000001", "0"}}, "[Checker]", "Interval=1", "[Sound]", "soundEnabled=False")
+        Dim form As Form1 = Start()
+        WriteData("B000000001 2 あまばんテスト商品 その1")
+
+        Ui.Run(Sub() form.Button3.PerformClick())
+        WaitFor(Function() Rows(form)(1).StartsWith("在庫あり|"))
+        StopCheck(form)
+        Assert.Equal("|B0UNKNOWN9||0", Rows(form)(0))
+    End Sub
 End Class
