@@ -596,7 +596,7 @@ ByVal lpFileName As String) As Int32
                 End If
 
                 If autoRetry = False And DataGridView1.Item(3, index).Value > 0 Then
-                    DataGridView1.Item(3, index).Value = orderCount - 1
+                    DataGridView1.Item(3, index).Value = DataGridView1.Item(3, index).Value - 1
 
                     order(index)
 

@@ -27,6 +27,24 @@ Public Class OrderTests
         WaitFor(Function() OrderPages().Length = 0)
     End Sub
 
+    <Fact>
+    Public Sub WithoutRetryAnOrderCountOfTwoOrdersTwice()
+        Settings.Default.AmazonPassword = "password"
+        WriteData("B000000002 3 あまばんテスト商品 その2")
+        WriteIni({{"B000000002", "2"}}, "[Checker]", "Interval=2", "[Sound]", "soundEnabled=False", "orderSound=False", "[Main]", "autoRetry=False")
+        Dim form As Form1 = Start()
+
+        Ui.Run(Sub() form.Button3.PerformClick())
+        WaitFor(Function() Log(form).Contains("あまばんテスト商品 その2 を注文しました。"))
+        StopCheck(form)
+
+        WaitFor(Function() Regex.Matches(Log(form), "その2の注文に成功しました。").Count >= 2)
+        Threading.Thread.Sleep(3000)
+        Assert.Equal(2, Regex.Matches(Log(form), "その2の注文に成功しました。").Count)
+        Assert.Equal(1, StockOf("B000000002"))
+        Assert.Equal(0, Ui.Run(Function() form.DataGridView1.Item(3, 0).Value))
+    End Sub
+
     <Theory>
     <InlineData("wrong", "yes", "on", True, "サイン・インに失敗しました。設定されているパスワードが正しいか確認してください。")>
     <InlineData("password", "no", "on", True, "その2の注文に失敗しました。AmazonのサイトにInternetExplorerでサインインしてください")>
