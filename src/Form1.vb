@@ -172,6 +172,10 @@ ByVal lpFileName As String) As Int32
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'タスクバーに戻すとLoadがもう一度来る
+        Static loaded As Boolean
+        If loaded Then Return
+        loaded = True
         bCloseFlag = False
         initialize()
     End Sub

@@ -52,6 +52,7 @@ Public Class MainWindowTests
     Public Sub ClosingTheWindowKeepsTheProgramAndExitEndsIt()
         WriteIni({{"B000000001", "0"}})
         Dim form As Form1 = Start()
+        Ui.Run(Sub() form.Button3.PerformClick())
 
         Ui.Run(Sub() form.Close())
         Assert.False(form.IsDisposed)
@@ -60,6 +61,8 @@ Public Class MainWindowTests
 
         Ui.Run(Sub() form.開くToolStripMenuItem.PerformClick())
         Assert.True(Ui.Run(Function() form.ShowInTaskbar))
+        Assert.Single(Rows(form))
+        Assert.True(Ui.Run(Function() form.Button2.Enabled))
 
         Ui.Run(Sub() form.終了FToolStripMenuItem.PerformClick())
         Assert.True(form.IsDisposed)
